@@ -131,15 +131,27 @@ Public Class Form1
         ' The " 0x " prefix is for display only; lblhex is never read back in this class.
         lblhex.Text = " 0x " & hexword
         ' The "&H" prefix makes the string conversion read the digits as hexadecimal, so "4A"
-        ' becomes 74. Unmatched input that is not valid hex, such as "G1", throws here.
-        lbldecimal.Text = CType("&H" & hexword, Integer)
-        ' The character is rebuilt from the decimal text rather than copied from the input, so it
-        ' shows the value the hex table produced, for example 74 gives "J".
-        lblword.Text = Chr(CType(lbldecimal.Text, Integer))
+        ' becomes 74. Unmatched input that is not valid hex, such as "G1", or whose code Chr
+        ' cannot give, such as "100", is refused with a message and clears every result.
+        Try
+            lbldecimal.Text = CType("&H" & hexword, Integer)
+            ' The character is rebuilt from the decimal text rather than copied from the input, so
+            ' it shows the value the hex table produced, for example 74 gives "J".
+            lblword.Text = Chr(CType(lbldecimal.Text, Integer))
+        Catch
+            MsgBox("Please Enter One Letter...")
+            lblhex.Text = ""
+            lbldecimal.Text = ""
+            lblword.Text = ""
+            binary.Text = ""
+            Exit Sub
+        End Try
 
-        ' This second table keys on the raw input again, not on hexword. Text that matches none of
-        ' these letters leaves binary showing its previous value. Each entry is the code in eight
-        ' digits with leading zeros, for example "a" is 0x61, which is 97 and gives 01100001.
+        ' Binary is first written from the decimal value, in eight digits with leading zeros, so
+        ' text that matches no letter, such as "41", still gets its own binary form.
+        binary.Text = Convert.ToString(CType(lbldecimal.Text, Integer), 2).PadLeft(8, "0")
+        ' This second table keys on the raw input again, not on hexword. Each entry is the code in
+        ' eight digits with leading zeros, for example "a" is 0x61, which is 97 and gives 01100001.
         If txtword.Text = "a" Then
             binary.Text = "01100001"
         End If

@@ -1,8 +1,9 @@
 ' One test a job of the Form1 window, run on a shown form as a user would use it.
 Public Class Form1Tests
 
-    Private Function Field(form As Form, name As String) As String
-        Return form.Controls(name).Text
+    ' Hex, decimal, character and binary, as the form shows them.
+    Private Function Results(form As Form) As String()
+        Return {form.Controls("lblhex").Text, form.Controls("lbldecimal").Text, form.Controls("lblword").Text, form.Controls("binary").Text}
     End Function
 
     ' Types text into the first field of a shown form and presses Convert.
@@ -49,9 +50,11 @@ Public Class Form1Tests
         Using form As New Form1
             form.Show()
             Convert(form, "J")
-            Assert.Equal({" 0x 4A", "74", "J", "01001010"}, {Field(form, "lblhex"), Field(form, "lbldecimal"), Field(form, "lblword"), Field(form, "binary")})
+            Assert.Equal({" 0x 4A", "74", "J", "01001010"}, Results(form))
             Convert(form, "a")
-            Assert.Equal({" 0x 61", "97", "a", "01100001"}, {Field(form, "lblhex"), Field(form, "lbldecimal"), Field(form, "lblword"), Field(form, "binary")})
+            Assert.Equal({" 0x 61", "97", "a", "01100001"}, Results(form))
+            Assert.Equal("Please Enter One Letter...", MessageFrom(Sub() Convert(form, "hello")))
+            Assert.Equal({"", "", "", ""}, Results(form))
         End Using
     End Sub
 
@@ -60,8 +63,8 @@ Public Class Form1Tests
         Using form As New Form1
             form.Show()
             Assert.Equal("Please Enter Something...", MessageFrom(Sub() Convert(form, "")))
-            Assert.Equal(" 0x 0", Field(form, "lblhex"))
-            Assert.Equal("0", Field(form, "lbldecimal"))
+            Assert.Equal(" 0x 0", Results(form)(0))
+            Assert.Equal("0", Results(form)(1))
         End Using
     End Sub
 
