@@ -11,7 +11,7 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim hexword As String
 
-        hexword = Convert.ToString(txtword.Text)
+        hexword = txtword.Text
         ' Matching is exact and case-sensitive, and case differs by 0x20, so "A" gives 41 and "a"
         ' gives 61. Text that matches no case is kept as typed and parsed as hex digits below.
         Select Case hexword
@@ -149,7 +149,7 @@ Public Class Form1
 
         ' Binary is first written from the decimal value, in eight digits with leading zeros, so
         ' text that matches no letter, such as "41", still gets its own binary form.
-        binary.Text = Convert.ToString(CType(lbldecimal.Text, Integer), 2).PadLeft(8, "0")
+        binary.Text = Convert.ToString(CType(lbldecimal.Text, Integer), 2).PadLeft(8, "0"c)
         ' This second table keys on the raw input again, not on hexword. Each entry is the code in
         ' eight digits with leading zeros, for example "a" is 0x61, which is 97 and gives 01100001.
         If txtword.Text = "a" Then
