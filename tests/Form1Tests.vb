@@ -1,4 +1,4 @@
-' One test a job of the Form1 window, run on a shown form as a user would use it.
+' Tests of the Form1 window's jobs, run on a shown form as a user would use it.
 Public Class Form1Tests
 
     ' Hex, decimal, character and binary, as the form shows them.
